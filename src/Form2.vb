@@ -11,6 +11,11 @@ Public Class Form2
         Dim column As String = "m1000"
         If k > 0 Then column = "m" & (2500 * (((k - 1) Mod 20) + 1))
         Me.ServprocTableAdapter1.FillBy(Me.VtwinrefDataSet9.servproc, CInt(Label1.Text))
+        ' Mono leaves the bound ListBoxes unselected after the fill; select the current row in
+        ' each, as Form4 reads them.
+        For i As Integer = 6 To 26
+            CType(Panel1.Controls("ListBox" & i), ListBox).SelectedIndex = BindingSource1.Position
+        Next
         Me.ServproctempTableAdapter.DeleteQuery()
         For Each row As DataRow In Me.VtwinrefDataSet9.servproc.Rows
             Dim action As String = row(column).ToString()

@@ -214,7 +214,10 @@ Namespace DataDynamics.ActiveReports
             s.OnBeforePrint()
             Dim items As New List(Of Doc.PageItem)
             h = If(s.CanShrink, 0, s.Height)
-            For Each c In s.Controls.Where(Function(x) x.Visible)
+            ' A subreport's growth pushes the controls below it down.
+            Dim grows As New List(Of KeyValuePair(Of Single, Single))
+            For Each c In s.Controls.Where(Function(x) x.Visible).OrderBy(Function(x) x.Top)
+                Dim dy = grows.Where(Function(g) g.Key <= c.Top + 0.001!).Sum(Function(g) g.Value)
                 Dim bottom = c.Top + c.Height
                 Dim sr = TryCast(c, SubReport)
                 If sr IsNot Nothing Then
@@ -226,14 +229,16 @@ Namespace DataDynamics.ActiveReports
                         Next
                         Dim sh As Single
                         For Each it In r.RunNested(sh)
-                            it.Bounds = New RectangleF(it.Bounds.X + c.Left, it.Bounds.Y + c.Top, it.Bounds.Width, it.Bounds.Height)
+                            it.Bounds = New RectangleF(it.Bounds.X + c.Left, it.Bounds.Y + c.Top + dy, it.Bounds.Width, it.Bounds.Height)
                             items.Add(it)
                         Next
-                        bottom = c.Top + sh
+                        bottom = c.Top + dy + sh
+                        grows.Add(New KeyValuePair(Of Single, Single)(c.Top + c.Height, Math.Max(0, sh - c.Height)))
                     End If
                 Else
                     Dim it = c.ToItem()
                     If it Is Nothing Then Continue For
+                    it.Bounds = New RectangleF(it.Bounds.X, it.Bounds.Y + dy, it.Bounds.Width, it.Bounds.Height)
                     items.Add(it)
                     bottom = it.Bounds.Bottom
                 End If
