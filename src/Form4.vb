@@ -9,9 +9,8 @@ Public Class Form4
     End Sub
 
     Private Sub Form4_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Me.CartTableAdapter.Fill(Me.VtwinrefDataSet13.cart)
-        ' ClearBeforeFill is True, so this filtered fill replaces the full fill above; ListBox1
-        ' then holds only cart rows for this entry and Form2.Label3.
+        ' ListBox1 holds only cart rows for this entry and Form2.Label3 (a full fill before this
+        ' one left its removed rows in ListBox1 under Mono).
         Me.CartTableAdapter.FillBy1(Me.VtwinrefDataSet13.cart, Me.Label1.Text, Form2.Label3.Text)
 
     End Sub

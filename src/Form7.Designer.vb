@@ -416,7 +416,7 @@ Partial Class Form7
         Me.ListBox1.FormattingEnabled = True
         Me.ListBox1.Location = New System.Drawing.Point(542, 127)
         Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Size = New System.Drawing.Size(10, 0)
+        Me.ListBox1.Size = New System.Drawing.Size(10, 17)
         Me.ListBox1.TabIndex = 6
         '
         'ListBox2
@@ -428,7 +428,7 @@ Partial Class Form7
         Me.ListBox2.FormattingEnabled = True
         Me.ListBox2.Location = New System.Drawing.Point(578, 124)
         Me.ListBox2.Name = "ListBox2"
-        Me.ListBox2.Size = New System.Drawing.Size(10, 0)
+        Me.ListBox2.Size = New System.Drawing.Size(10, 17)
         Me.ListBox2.TabIndex = 7
         '
         'ListBox3
@@ -440,7 +440,7 @@ Partial Class Form7
         Me.ListBox3.FormattingEnabled = True
         Me.ListBox3.Location = New System.Drawing.Point(613, 120)
         Me.ListBox3.Name = "ListBox3"
-        Me.ListBox3.Size = New System.Drawing.Size(10, 0)
+        Me.ListBox3.Size = New System.Drawing.Size(10, 17)
         Me.ListBox3.TabIndex = 8
         '
         'Form7
