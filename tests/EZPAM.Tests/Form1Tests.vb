@@ -15,11 +15,6 @@ Public Class Form1Tests
         Return TestDb.Forms.Form1
     End Function
 
-    ''' <summary>Each printed item's text, "=link" after a linked one, joined by "/".</summary>
-    Private Shared Function Printed(ByVal f As EZ_PAM.Form1) As String
-        Return String.Join("/", f.Viewer1.Document.Pages.SelectMany(Function(p) p.Items).Select(Function(it) it.Text & If(String.IsNullOrEmpty(it.HyperLink), "", "=" & it.HyperLink)))
-    End Function
-
     Private Shared Function FindModel(ByVal family As String, ByVal year As String) As EZ_PAM.Form1
         Dim f = Start("INSERT INTO bikecode (Bikec, ""desc"", Family, vincode, year1, year2) VALUES " &
                       "('FXDLI', 'Dyna Low Rider Injected', 'DYNA', 'GD', 2009, 2012), ('FXDL', 'Dyna Low Rider', 'DYNA', 'GD', 2004, 2008), " &
@@ -32,7 +27,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub LoadShowsTheWelcome()
-        Dim shown = Printed(Start())
+        Dim shown = Printed(Start().Viewer1)
         Assert.StartsWith("Welcome To EZ-PAM/EZ-PAM keeps the maintenance", shown)
         Assert.Contains("press Find Model", shown)
     End Sub
@@ -40,7 +35,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub FindModelListsTheFamilysModelsOfTheYear()
         Dim f = FindModel("DYNA", "2007")
-        Dim shown = Printed(f)
+        Dim shown = Printed(f.Viewer1)
         Assert.Contains("DYNA/2007/Family/", shown)
         Assert.Contains("FXDL=GD/Dyna Low Rider/2004/2008", shown)
         Assert.Contains("FXDB=GX/Dyna Street Bob/2006/2010", shown)
@@ -50,18 +45,14 @@ Public Class Form1Tests
         Next
         f.ComboBox1.SelectedItem = "SOFTAIL"
         f.Button1.PerformClick()
-        Assert.Contains("FLSTC=BJ/Heritage Softail Classic", Printed(f))
-        Assert.DoesNotContain("FXD", Printed(f))
+        Assert.Contains("FLSTC=BJ/Heritage Softail Classic", Printed(f.Viewer1))
+        Assert.DoesNotContain("FXD", Printed(f.Viewer1))
     End Sub
 
     <Fact>
     Public Sub ClickingAModelFillsTheModelFields()
         Dim f = FindModel("DYNA", "2005")
-        Dim s As Single = 96 * f.Viewer1.ReportViewer.Zoom
-        Dim it = f.Viewer1.Document.Pages(0).Items.Single(Function(x) x.HyperLink = "GD")
-        Dim x0 = 10 + f.Viewer1.AutoScrollPosition.X + (it.Bounds.X + it.Bounds.Width / 2) * s
-        Dim y0 = 10 + f.Viewer1.AutoScrollPosition.Y + (it.Bounds.Y + it.Bounds.Height / 2) * s
-        GetType(Windows.Forms.Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Viewer1, {New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, CInt(x0), CInt(y0), 0)})
+        Click(f.Viewer1, "GD")
         Assert.Equal({"FXDL", "DYNA", "Dyna Low Rider", "GD", "2005"}, {f.Label10.Text, f.Label4.Text, f.TextBox7.Text, f.TextBox8.Text, f.Label5.Text})
     End Sub
 
@@ -72,7 +63,7 @@ Public Class Form1Tests
                       "('" & Vin & "', 12500, 'Engine Oil', 'Replace'), ('OTHERVIN', 20000, 'Brake Fluid', 'Replace')")
         f.TextBox1.Text = Vin : f.Label5.Text = "2005" : f.Label10.Text = "FXDL" : f.TextBox7.Text = "Dyna Low Rider"
         f.Button2.PerformClick()
-        Dim shown = Printed(f)
+        Dim shown = Printed(f.Viewer1)
         Assert.Contains("2005/" & Vin & "/FXDL/Dyna Low Rider/12,500/Last Recorded Service/ Miles", shown)
         Assert.Contains("Engine Oil/Replace/Spark Plugs/Inspect", shown)
         For Each other In {"5,000", "Primary Chaincase", "20,000", "Brake Fluid"}
@@ -84,7 +75,7 @@ Public Class Form1Tests
     Public Sub VendorsListsEachVendorWithItsDetailsLink()
         Dim f = Start("INSERT INTO vendors (vname, vaddy, vcity, vstate, vzip, vphone, vfax, vnotes) VALUES ('Zenith Parts', '9 Oak Rd', 'Madison', 'WI', 53703, 5550123, '5550124', 'Mail order')")
         f.Button4.PerformClick()
-        Dim shown = Printed(f)
+        Dim shown = Printed(f.Viewer1)
         Assert.Contains("Zenith Parts=Zenith Parts|9 Oak Rd||Madison|WI|53703|5550123|5550124|Mail order/", shown)
         Assert.True(shown.IndexOf("Backyard Garage=") < shown.IndexOf("Main Street Cycles=") AndAlso shown.IndexOf("Main Street Cycles=") < shown.IndexOf("Zenith Parts="))
     End Sub
@@ -93,7 +84,7 @@ Public Class Form1Tests
     Public Sub PartsCartShowsTheCartRowsByPartWithTheirTotal()
         Dim f = Start("INSERT INTO cart (partnum, ""desc"", qty) VALUES ('44082-00C', 'Brake Pads, Front', 2), ('44082-00C', 'Brake Pads, Front', 3)")
         f.Button5.PerformClick()
-        Dim shown = Printed(f)
+        Dim shown = Printed(f.Viewer1)
         Assert.Contains("Shopping List", shown)
         Assert.Contains("44082-00C", shown)
         Assert.Contains("Brake Pads, Front", shown)
@@ -105,7 +96,7 @@ Public Class Form1Tests
         Dim f = Start()
         Dim id = TestDb.Exec("INSERT INTO notes (text1, eztitle) VALUES ('Adjust with the rear wheel off the ground.', 'Belt tension'); SELECT last_insert_rowid()")
         f.Button6.PerformClick()
-        Dim shown = Printed(f)
+        Dim shown = Printed(f.Viewer1)
         Assert.Contains("Belt tension=" & id.ToString() & "/", shown)
         Assert.True(shown.IndexOf("Belt tension=") < shown.IndexOf("Spark plugs=") AndAlso shown.IndexOf("Spark plugs=") < shown.IndexOf("Oil level="))
     End Sub
@@ -115,14 +106,14 @@ Public Class Form1Tests
         Dim f = Start("INSERT INTO notes (text1, eztitle) VALUES ('Check the rider''s sag with gear on.', 'Suspension'), ('Rear belt: check the deflection.', 'Belt tension')")
         f.TextBox3.Text = "BELT"
         f.Button7.PerformClick()
-        Dim shown = Printed(f)
+        Dim shown = Printed(f.Viewer1)
         Assert.Contains("Edit=4/Belt tension/Rear belt: check the deflection.", shown)
         For Each other In {"Suspension", "Oil level", "Spark plugs"}
             Assert.DoesNotContain(other, shown)
         Next
         f.TextBox3.Text = "rider's"
         f.Button7.PerformClick()
-        shown = Printed(f)
+        shown = Printed(f.Viewer1)
         Assert.Contains("Suspension", shown)
         Assert.DoesNotContain("Belt tension", shown)
     End Sub

@@ -24,6 +24,28 @@ Friend Module TestDb
         End Using
     End Function
 
+    ''' <summary>Each printed item's text, with "=link" after a linked one, joined by "/".</summary>
+    Friend Function Printed(ByVal v As DataDynamics.ActiveReports.Viewer.Viewer) As String
+        Return String.Join("/", v.Document.Pages.SelectMany(Function(p) p.Items).Select(Function(it) it.Text & If(String.IsNullOrEmpty(it.HyperLink), "", "=" & it.HyperLink)))
+    End Function
+
+    ''' <summary>A mouse click on the middle of the item that carries the link.</summary>
+    Friend Sub Click(ByVal v As DataDynamics.ActiveReports.Viewer.Viewer, ByVal link As String)
+        Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim d = v.Document
+        Dim s As Single = 96 * v.ReportViewer.Zoom
+        Dim paper As Single = CSng(d.GetType().GetField("PaperHeight", Hidden).GetValue(d))
+        For i = 0 To d.Pages.Count - 1
+            For Each it In d.Pages(i).Items.Where(Function(x) x.HyperLink = link)
+                Dim x = 10 + v.AutoScrollPosition.X + (it.Bounds.X + it.Bounds.Width / 2) * s
+                Dim y = 10 + i * (paper * s + 10) + v.AutoScrollPosition.Y + (it.Bounds.Y + it.Bounds.Height / 2) * s
+                GetType(Windows.Forms.Control).GetMethod("OnMouseClick", Hidden).Invoke(v, {New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, CInt(x), CInt(y), 0)})
+                Return
+            Next
+        Next
+        Throw New Xunit.Sdk.XunitException("no link " & link & " in " & Printed(v))
+    End Sub
+
     Friend ReadOnly Property Forms() As EZ_PAM.My.MyProject.MyForms
         Get
             Return EZ_PAM.My.MyProject.Forms
