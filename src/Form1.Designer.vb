@@ -47,6 +47,8 @@ Partial Class Form1
         Me.Viewer1 = New DataDynamics.ActiveReports.Viewer.Viewer()
         Me.VtwinrefDataSet = New EZ_PAM.vtwinrefDataSet()
         Me.BikecodeTableAdapter = New EZ_PAM.vtwinrefDataSetTableAdapters.bikecodeTableAdapter()
+        Me.VtwinrefDataSet25 = New EZ_PAM.vtwinrefDataSet25()
+        Me.BikeTableAdapter = New EZ_PAM.vtwinrefDataSet25TableAdapters.bikeTableAdapter()
         CType(Me.VtwinrefDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
@@ -257,4 +259,6 @@ Partial Class Form1
     Friend WithEvents Viewer1 As DataDynamics.ActiveReports.Viewer.Viewer
     Friend WithEvents VtwinrefDataSet As EZ_PAM.vtwinrefDataSet
     Friend WithEvents BikecodeTableAdapter As EZ_PAM.vtwinrefDataSetTableAdapters.bikecodeTableAdapter
+    Friend WithEvents VtwinrefDataSet25 As EZ_PAM.vtwinrefDataSet25
+    Friend WithEvents BikeTableAdapter As EZ_PAM.vtwinrefDataSet25TableAdapters.bikeTableAdapter
 End Class

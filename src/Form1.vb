@@ -20,10 +20,24 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' A model's link in report 14 is its vincode; the bikecode row of that vincode and the
-    ''' year fills the model fields.
+    ''' A note's link in report 20 is its ID, shown by report 18; Last Service's epicN and picN
+    ''' store and show picture N of the VIN's bike. A model's link in report 14 is its vincode;
+    ''' the bikecode row of that vincode and the year fills the model fields.
     ''' </summary>
     Private Sub Viewer1_HyperLink(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.Viewer.HyperLinkEventArgs) Handles Viewer1.HyperLink
+        If IsNumeric(e.HyperLink) Then
+            Dim note As New NewActiveReport18
+            note.Parameters("id").Value = e.HyperLink
+            ShowReport(note)
+            Exit Sub
+        ElseIf e.HyperLink Like "epic#" Then
+            Dim dialog As New OpenFileDialog With {.Filter = "Images|*.bmp;*.gif;*.jpg;*.jpeg;*.png"}
+            If dialog.ShowDialog() = DialogResult.OK Then StorePicture(CInt(Strings.Right(e.HyperLink, 1)), dialog.FileName)
+            Exit Sub
+        ElseIf e.HyperLink Like "pic#" Then
+            ShowPicture(Strings.Right(e.HyperLink, 1))
+            Exit Sub
+        End If
         If Not IsNumeric(TextBox9.Text) Then Exit Sub
         Me.BikecodeTableAdapter.FillBy(Me.VtwinrefDataSet.bikecode, e.HyperLink, CInt(TextBox9.Text))
         If Me.VtwinrefDataSet.bikecode.Rows.Count = 0 Then Exit Sub
@@ -33,6 +47,20 @@ Public Class Form1
         TextBox7.Text = row.desc
         TextBox8.Text = row.vincode
         Label5.Text = TextBox9.Text
+    End Sub
+
+    Friend Sub StorePicture(ByVal picture As Integer, ByVal path As String)
+        If Me.BikeTableAdapter.FillBy(Me.VtwinrefDataSet25.bike, TextBox1.Text) = 0 Then Me.BikeTableAdapter.InsertQuery(TextBox1.Text)
+        Me.BikeTableAdapter.UpdateQuery(picture, path, TextBox1.Text)
+    End Sub
+
+    Private Sub ShowPicture(ByVal picture As String)
+        If Me.BikeTableAdapter.FillBy(Me.VtwinrefDataSet25.bike, TextBox1.Text) = 0 Then Exit Sub
+        Dim path As String = Me.VtwinrefDataSet25.bike(0)("pic" & picture).ToString()
+        If Not System.IO.File.Exists(path) Then Exit Sub
+        Dim window As New Form With {.Text = "Picture" & picture, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
+        window.Controls.Add(New PictureBox With {.Image = Image.FromFile(path), .SizeMode = PictureBoxSizeMode.AutoSize})
+        window.Show()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

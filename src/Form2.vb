@@ -47,6 +47,10 @@ Public Class Form2
         ElseIf link(0) = "Delete" Then
             Me.ServproctempTableAdapter.DeleteQuery2(link(1))
             RunSchedule()
+        ElseIf link.Length = 4 Then
+            ' A part's link (NewActiveReport3), oemnum|cat|subcat|placement, puts one in the cart.
+            Me.CartTableAdapter.InsertQuery(link(0), CInt(link(1)), CInt(link(2)), CInt(link(3)), Today, Label3.Text)
+            RunSchedule()
         End If
     End Sub
 

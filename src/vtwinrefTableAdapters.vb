@@ -334,7 +334,8 @@ Namespace vtwinrefDataSet13TableAdapters
         Public Sub New()
             MyBase.New("SELECT ID, partnum, ""desc"", qty, labor, price, notes, vendor, cat, subcat, fits, cdate, procname, procact, vin FROM cart",  _
                 "SELECT ID, partnum, ""desc"", qty, labor, price, notes, vendor, cat, subcat, fits, cdate, procname, procact, vin FROM cart WHERE procname = ? AND vin = ?",  _
-                "DELETE FROM cart WHERE ID = ?")
+                "DELETE FROM cart WHERE ID = ?",  _
+                "INSERT INTO cart (partnum, ""desc"", qty, cat, subcat, fits, cdate, procname, procact, vin) SELECT p.oemnum, p.""desc"", 1, i.cat, i.subcat, i.placeID, ?, s.servproc, s.procaction, ? FROM servproctemp s JOIN procitems i ON i.procdesc = s.servproc AND i.procaction = s.procaction, partnum p WHERE p.oemnum = ? AND i.cat = ? AND i.subcat = ? AND i.placeID = ? LIMIT 1")
         End Sub
         
         Public Overloads Overridable Function Fill(ByVal dataTable As vtwinrefDataSet13.cartDataTable) As Integer
@@ -347,6 +348,44 @@ Namespace vtwinrefDataSet13TableAdapters
         
         Public Overridable Function DeleteQuery2(ByVal ID As Integer) As Integer
             Return Me.ExecuteWith(2, ID)
+        End Function
+        
+        '''<summary>
+        '''One of the part, with its description, for the scheduled procedure whose procitems row has its cat, subcat and placement.
+        '''</summary>
+        Public Overridable Function InsertQuery(ByVal partnum As String, ByVal cat As Integer, ByVal subcat As Integer, ByVal fits As Integer, ByVal [cdate] As Date, ByVal vin As String) As Integer
+            Return Me.ExecuteWith(3, [cdate], vin, partnum, cat, subcat, fits)
+        End Function
+    End Class
+End Namespace
+
+Namespace vtwinrefDataSet25TableAdapters
+    
+    Public Class bikeTableAdapter
+        Inherits Global.EZ_PAM.SqliteTableAdapter
+        
+        Public Sub New()
+            MyBase.New("SELECT ID, bcode, model, byear, mileage, vin, pic1, pic2, pic3, pic4 FROM bike WHERE vin = ?",  _
+                "INSERT INTO bike (vin) VALUES (?)",  _
+                "UPDATE bike SET pic1 = ? WHERE vin = ?",  _
+                "UPDATE bike SET pic2 = ? WHERE vin = ?",  _
+                "UPDATE bike SET pic3 = ? WHERE vin = ?",  _
+                "UPDATE bike SET pic4 = ? WHERE vin = ?")
+        End Sub
+        
+        Public Overloads Overridable Function FillBy(ByVal dataTable As vtwinrefDataSet25.bikeDataTable, ByVal vin As String) As Integer
+            Return Me.FillWith(dataTable, 0, vin)
+        End Function
+        
+        Public Overridable Function InsertQuery(ByVal vin As String) As Integer
+            Return Me.ExecuteWith(1, vin)
+        End Function
+        
+        '''<summary>
+        '''Stores path in picture column pic1 .. pic4 (picture) of the VIN's bike row.
+        '''</summary>
+        Public Overridable Function UpdateQuery(ByVal picture As Integer, ByVal path As String, ByVal vin As String) As Integer
+            Return Me.ExecuteWith(1 + picture, path, vin)
         End Function
     End Class
 End Namespace

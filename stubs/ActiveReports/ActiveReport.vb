@@ -99,6 +99,8 @@ Namespace DataDynamics.ActiveReports
             RaiseEvent ReportStart(Me, EventArgs.Empty)
             RaiseEvent DataInitialize(Me, EventArgs.Empty)
             _rows = Query()
+            ' A report run on its own prints its sections once, fields empty, when no row is found.
+            If _rows.Rows.Count = 0 AndAlso Not _nested Then _rows.Rows.Add()
             Dim heads = Sections.OfType(Of GroupHeader).ToList()
             Dim foots = Sections.OfType(Of GroupFooter).Reverse().ToList()
             Dim starts(heads.Count) As Integer
@@ -261,7 +263,8 @@ Namespace DataDynamics.ActiveReports
                 _y += h
                 Return
             End If
-            If _break OrElse (_y + h > BodyBottom() AndAlso _y > _bodyTop) Then NewPage(True)
+            ' The break after a detail falls before the next record: footers close the record's page.
+            If (_break AndAlso (TypeOf s Is Detail OrElse TypeOf s Is GroupHeader)) OrElse (_y + h > BodyBottom() AndAlso _y > _bodyTop) Then NewPage(True)
             Dim base = _y, shift = 0!
             For Each it In items.OrderBy(Function(x) x.Bounds.Y)
                 If _stop Then Return

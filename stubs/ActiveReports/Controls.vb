@@ -229,6 +229,7 @@ Namespace DataDynamics.ActiveReports
         Friend Overrides Function ToItem() As Doc.PageItem
             Dim it = MyBase.ToItem()
             it.Image = Image
+            it.Text = Nothing ' a picture prints its image, not the field it is bound to
             Return it
         End Function
     End Class

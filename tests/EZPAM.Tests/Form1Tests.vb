@@ -118,6 +118,60 @@ Public Class Form1Tests
         Assert.DoesNotContain("Belt tension", shown)
     End Sub
 
+    <Fact>
+    Public Sub FindModelForAYearNoModelCoversShowsTheNotice()
+        Dim shown = Printed(FindModel("DYNA", "1950").Viewer1)
+        Assert.Contains("1950/This Model Year is not Covered", shown)
+        Assert.DoesNotContain("Family", shown)
+    End Sub
+
+    <Fact>
+    Public Sub LastServiceForAVinWithoutRecordsShowsTheNotice()
+        Dim f = Start("INSERT INTO maintrec (vin, mileage, servdesc, servproc) VALUES ('OTHERVIN', 20000, 'Brake Fluid', 'Replace')")
+        f.TextBox1.Text = Vin : f.Label10.Text = "FXDL"
+        f.Button2.PerformClick()
+        Dim shown = Printed(f.Viewer1)
+        Assert.Contains(Vin & "/FXDL/", shown)
+        Assert.EndsWith("/No Records For This VIN", shown)
+        Assert.DoesNotContain("Brake Fluid", shown)
+    End Sub
+
+    <Fact>
+    Public Sub ANotesTitleShowsThatNotesPicture()
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "ezpam-note.png")
+        Using b As New Drawing.Bitmap(3, 2) : b.Save(png, Drawing.Imaging.ImageFormat.Png) : End Using
+        Dim f = Start("INSERT INTO notes (text1, eztitle, pic) VALUES ('The wiring', 'Wiring', '" & png & "')")
+        f.Button6.PerformClick()
+        Click(f.Viewer1, "3")
+        Dim items = f.Viewer1.Document.Pages.SelectMany(Function(p) p.Items).ToList()
+        Assert.Equal(3, items.Single(Function(it) it.Image IsNot Nothing).Image.Width)
+        Assert.Equal("", Printed(f.Viewer1))
+        f.Button6.PerformClick()
+        Click(f.Viewer1, "1")
+        Assert.DoesNotContain(f.Viewer1.Document.Pages.SelectMany(Function(p) p.Items), Function(it) it.Image IsNot Nothing OrElse it.HyperLink <> "")
+    End Sub
+
+    <Fact>
+    Public Sub LastServicesPictureLinksShowThePictureStoredForTheVin()
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "ezpam-bike.png")
+        Using b As New Drawing.Bitmap(5, 4) : b.Save(png, Drawing.Imaging.ImageFormat.Png) : End Using
+        Dim f = Start()
+        f.TextBox1.Text = Vin
+        f.StorePicture(1, png)
+        f.Button2.PerformClick()
+        Dim before = Windows.Forms.Application.OpenForms.Count
+        Click(f.Viewer1, "pic2")
+        Assert.Equal(before, Windows.Forms.Application.OpenForms.Count)
+        Click(f.Viewer1, "pic1")
+        Dim window = Windows.Forms.Application.OpenForms(before)
+        Assert.Equal(New Drawing.Size(5, 4), window.Controls.OfType(Of Windows.Forms.PictureBox)().Single().Image.Size)
+        window.Close()
+        f.TextBox1.Text = "OTHERVIN"
+        Click(f.Viewer1, "pic1")
+        Assert.Equal(before, Windows.Forms.Application.OpenForms.Count)
+        Assert.Equal(png & "|", TestDb.Exec("SELECT group_concat(vin || pic1 || '|' || ifnull(pic2, ''), ';') FROM bike").ToString().Replace(Vin, ""))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         TestDb.Forms.Form1 = Nothing
     End Sub

@@ -86,6 +86,18 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
+    Public Sub APartsLinkPutsOneInTheCartForItsScheduledProcedure()
+        Dim f2 = Schedule(10000)
+        Click(f2.Viewer1, "63731-99A|1|1|1")
+        Click(f2.Viewer1, "63731-99A|1|1|1")
+        Dim row = "63731-99A|Oil Filter, Chrome|1|1|1|1|Engine Oil|Replace|" & Vin & "|" & Today.ToString("yyyy-MM-dd")
+        Assert.Equal(row & ";" & row, Rows("SELECT partnum || '|' || ""desc"" || '|' || qty || '|' || cat || '|' || subcat || '|' || fits || '|' || procname || '|' || procact || '|' || vin || '|' || substr(cdate, 1, 10) AS r FROM cart"))
+        Assert.Contains("63731-99A=63731-99A|1|1|1/Oil Filter, Chrome/63731-99A/1/QTY/63731-99A/1/QTY/", Printed(f2.Viewer1))
+        f2.Button1.PerformClick()
+        Assert.Equal("63731-99A|Engine Oil;63731-99A|Engine Oil", Rows("SELECT i.partnum || '|' || r.servdesc AS r FROM maintitem i JOIN maintrec r ON r.vin = i.vin AND r.mileage = i.miles JOIN procitems p ON p.procdesc = r.servdesc AND p.cat = i.cat"))
+    End Sub
+
+    <Fact>
     Public Sub SaveRecordsTheScheduleAndHistoryOpensTheRecordsAtAMileage()
         Dim f2 = Saved()
         Dim day = "|Main Street Cycles|" & Today.ToString("yyyy-MM-dd")
