@@ -34,7 +34,7 @@ Namespace DataDynamics.ActiveReports
         Private _ds As Object
         Private _rows As DataTable
         Private _row As Integer
-        Private _nested, _stop, _break As Boolean
+        Private _nested, _stop, _break, _empty As Boolean
         Private _y, _bodyTop As Single
         Private _out As List(Of Doc.PageItem)
 
@@ -100,7 +100,8 @@ Namespace DataDynamics.ActiveReports
             RaiseEvent DataInitialize(Me, EventArgs.Empty)
             _rows = Query()
             ' A report run on its own prints its sections once, fields empty, when no row is found.
-            If _rows.Rows.Count = 0 AndAlso Not _nested Then _rows.Rows.Add()
+            _empty = _rows.Rows.Count = 0 AndAlso Not _nested
+            If _empty Then _rows.Rows.Add()
             Dim heads = Sections.OfType(Of GroupHeader).ToList()
             Dim foots = Sections.OfType(Of GroupFooter).Reverse().ToList()
             Dim starts(heads.Count) As Integer
@@ -225,6 +226,8 @@ Namespace DataDynamics.ActiveReports
                 If sr IsNot Nothing Then
                     bottom = c.Top
                     Dim r = sr.Report
+                    ' Under that empty record, a subreport that would take values from it prints nothing.
+                    If _empty AndAlso r IsNot Nothing AndAlso r.Parameters.Any(Function(x) x.Value Is Nothing) Then r = Nothing
                     If r IsNot Nothing Then
                         For Each p In r.Parameters.Where(Function(x) x.Value Is Nothing)
                             If _row >= 0 AndAlso _rows.Columns.Contains(p.Key) Then p.Value = Convert.ToString(Lookup(p.Key, _row))

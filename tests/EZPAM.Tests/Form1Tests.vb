@@ -116,6 +116,9 @@ Public Class Form1Tests
         shown = Printed(f.Viewer1)
         Assert.Contains("Suspension", shown)
         Assert.DoesNotContain("Belt tension", shown)
+        f.TextBox3.Text = "no such text"
+        f.Button7.PerformClick()
+        Assert.DoesNotContain("Suspension", Printed(f.Viewer1))
     End Sub
 
     <Fact>
