@@ -97,7 +97,7 @@ Public Class NewActiveReport1
             If Form1.Label10.Text = "FXSTD" And Form2.Label1.Text = 2006 Then
                 currentmodel = "FXSTD"
             End If
-            If (Form1.Label10.Text Like "FXST*" Or Form1.Label10.Text Like "FXSTB*" Or Form1.Label10.Text Like "FXSTS*") And Form2.Label1.Text = 2006 Then
+            If (Form1.Label10.Text Like "FXST*" Or Form1.Label10.Text Like "FXSTB*" Or Form1.Label10.Text Like "FXSTS*") And Form1.Label10.Text <> "FXSTD" And Form2.Label1.Text = 2006 Then
                 currentmodel = "FXST/B/S"
             End If
             If (Form1.Label10.Text = "FLSTC" Or Form1.Label10.Text = "FLSTN" Or Form1.Label10.Text = "FLSTSC") And Form2.Label1.Text = 2007 Then

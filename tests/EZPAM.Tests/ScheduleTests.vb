@@ -9,12 +9,12 @@ Public Class ScheduleTests
     Private Const Vin As String = "1HD1BJY10YB000001"
 
     ''' <summary>Form1 filled as a model pick leaves it; its schedule button opens Form2.</summary>
-    Private Shared Function Schedule(ByVal miles As Integer) As EZ_PAM.Form2
+    Private Shared Function Schedule(ByVal miles As Integer, Optional ByVal year As String = "2004", Optional ByVal model As String = "FLSTC") As EZ_PAM.Form2
         TestDb.Fresh()
         With TestDb.Forms.Form1
             .Show()
             .TextBox1.Text = Vin : .TextBox2.Text = miles.ToString() : .TextBox6.Text = "Main Street Cycles"
-            .Label5.Text = "2004" : .Label10.Text = "FLSTC" : .Label4.Text = "SOFTAIL"
+            .Label5.Text = year : .Label10.Text = model : .Label4.Text = "SOFTAIL"
             .TextBox7.Text = "Heritage Softail Classic" : .TextBox8.Text = "BJ"
             .Button3.PerformClick()
         End With
@@ -62,6 +62,16 @@ Public Class ScheduleTests
             Assert.Contains(r(0) & "/" & r(1) & "/Edit=Edit|" & r(0) & "/Delete=Delete|" & r(0), shown)
         Next
         Assert.Equal(due.Split(";"c).Length, Split(shown, "=Edit|").Length - 1)
+    End Sub
+
+    <Fact>
+    Public Sub CapacitiesFooterShowsTheFXSTDOf2006NotTheFXSTGroup()
+        Dim f2 = Schedule(1000, "2006", "FXSTD")
+        TestDb.Exec("INSERT INTO capacities (bikeID, oil, myear1, myear2) VALUES ('FXSTD', '3.5 qts', 2006, 2006), ('FXST/B/S', '2.5 qts', 2006, 2006)")
+        Click(f2.Viewer1, "Delete|Engine Oil")
+        Dim shown = Printed(f2.Viewer1)
+        Assert.Contains("3.5 qts", shown)
+        Assert.DoesNotContain("2.5 qts", shown)
     End Sub
 
     <Fact>
