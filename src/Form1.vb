@@ -68,6 +68,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If Not IsNumeric(TextBox2.Text) Then Exit Sub
         Form2.Label1.Text = Label5.Text
         Form2.Label2.Text = TextBox7.Text
         Form2.Label3.Text = TextBox1.Text

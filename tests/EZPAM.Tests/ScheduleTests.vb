@@ -75,6 +75,21 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
+    Public Sub MilesNotANumberOpenNoScheduleAndLeaveARerunShowingTheRest()
+        Dim f2 = Schedule(10000)
+        TestDb.Forms.Form1.TextBox2.Text = ""
+        Click(f2.Viewer1, "Delete|Engine Oil")
+        Assert.Contains("Primary Chaincase Lubricant/Replace/Edit=Edit|Primary Chaincase Lubricant", Printed(f2.Viewer1))
+        f2.Close()
+        Dim thrown As Exception = Nothing
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(o, e) thrown = e.Exception
+        AddHandler Windows.Forms.Application.ThreadException, record
+        TestDb.Forms.Form1.Button3.PerformClick()
+        RemoveHandler Windows.Forms.Application.ThreadException, record
+        Assert.Null(thrown)
+    End Sub
+
+    <Fact>
     Public Sub EditLinkChangesTheActionAndDeleteLinkDropsTheProcedure()
         Dim f2 = Schedule(10000)
         TestDb.Exec("INSERT INTO cart (partnum, qty, procname, vin) VALUES ('32310-99A', 2, 'Spark Plugs', '" & Vin & "')")
