@@ -19,15 +19,15 @@ Public Class Form4
 
 
         ' Implicit conversion; non-numeric text throws before anything is deleted.
-        Dim yes As Integer = Form1.TextBox2.Text
-        Dim docprov As String
-        docprov = Form1.TextBox6.Text
+        Dim mymiles As Integer = Form1.TextBox2.Text
+        Dim myprovider As String
+        myprovider = Form1.TextBox6.Text
 
-        Dim dtrnum As Integer
-        dtrnum = Form2.Label1.Text
+        Dim myyear As Integer
+        myyear = Form2.Label1.Text
 
         Dim mytempprice As Integer
-        Dim myrowcnt, myservcnt, nrows, prepcnt As Integer
+        Dim myrowcnt, myservcnt, mymatches As Integer
         Dim myproclin As String
         Dim myarray As New ArrayList
 
@@ -35,9 +35,6 @@ Public Class Form4
         ' rebuild.
         Dim zoom As Single = Form2.Viewer1.ReportViewer.Zoom
 
-
-        Dim prepdent As String
-        prepdent = Form2.Label3.Text
 
         ' Temporary rows for this entry are removed before the single insert below.
         Form2.ServproctempTableAdapter.DeleteQuery2(Label1.Text)
@@ -51,7 +48,6 @@ Public Class Form4
 
         Next
 
-        Dim mystring As String = ""
         myarray.Clear()
 
         myrowcnt = Form2.ListBox6.Items.Count
@@ -82,21 +78,21 @@ Public Class Form4
                 myarray.Add(Form2.ListBox26.Text)
 
 
-                prepcnt = 0
+                mymatches = 0
                 For i As Integer = 0 To (myarray.Count - 1)
 
                     myproclin = myarray(i).ToString()
                     If myproclin = ComboBox1.Text Then
-                        prepcnt = prepcnt + 1
+                        mymatches = mymatches + 1
                     End If
                 Next
             End If
 
             ' Zero matches gives a price of 0, with no division.
-            If prepcnt Then
+            If mymatches Then
                 ' "/" yields a Double that is rounded into the Integer, e.g. 3 matches gives
                 ' 16666.67, stored as 16667.
-                mytempprice = 50000 / prepcnt
+                mytempprice = 50000 / mymatches
             Else
                 mytempprice = 0
 
@@ -105,7 +101,7 @@ Public Class Form4
 
         Next
 
-        Form2.ServproctempTableAdapter.InsertQuery(Label1.Text, ComboBox1.Text, CInt(Form1.TextBox2.Text), docprov, dtrnum, Form2.Label3.Text, mytempprice)
+        Form2.ServproctempTableAdapter.InsertQuery(Label1.Text, ComboBox1.Text, CInt(Form1.TextBox2.Text), myprovider, myyear, Form2.Label3.Text, mytempprice)
 
 
         Dim rpt As NewActiveReport1
@@ -114,9 +110,9 @@ Public Class Form4
         rpt.Run()
 
         Form2.Viewer1.Document = rpt.Document
-        Dim dblpage As Integer
-        Form2.Viewer1.Document.Find(Label1.Text, dblpage)
-        Form2.Viewer1.ReportViewer.CurrentPage = dblpage + 1
+        Dim mypage As Integer
+        Form2.Viewer1.Document.Find(Label1.Text, mypage)
+        Form2.Viewer1.ReportViewer.CurrentPage = mypage + 1
         Form2.Viewer1.Document.Find("*******************************", 1)
 
         Form2.Viewer1.ReportViewer.Zoom = zoom
