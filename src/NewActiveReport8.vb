@@ -6,15 +6,13 @@ Public Class NewActiveReport8
 
     Private Sub NewActiveReport8_ReportStart(ByVal sender As Object, _
     ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Dim xx As Integer
-        Dim vv As String
-        xx = Form3.TextBox1.Text
-        vv = Form2.Label3.Text
+        Dim miles As Integer
+        miles = Form3.TextBox1.Text
 
         ' Index 0 fills the mileage placeholder and index 1 the VIN placeholder, in the order they
         ' appear in the SQL.
-        Parameters(0).Value = CStr(xx)
-        Parameters(1).Value = vv
+        Parameters(0).Value = CStr(miles)
+        Parameters(1).Value = Form2.Label3.Text
 
     End Sub
 

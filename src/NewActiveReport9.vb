@@ -125,12 +125,11 @@ Public Class NewActiveReport9
     Private Sub NewActiveReport9_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         ' Empty or non-numeric text throws InvalidCastException on this implicit Integer
         ' conversion.
-        Dim pid As Integer = Form3.TextBox1.Text()
-        Dim ref As String = Form2.Label3.Text
+        Dim miles As Integer = Form3.TextBox1.Text()
 
         ' Set by position, so the order must match the parameters in the stored SQL.
-        Parameters(0).Value = CStr(pid)
-        Parameters(1).Value = ref
+        Parameters(0).Value = CStr(miles)
+        Parameters(1).Value = Form2.Label3.Text
 
     End Sub
 
