@@ -1,7 +1,7 @@
 Public Class Form7
     ''' <summary>
-    ''' Label1.Text is expected as pipe-separated fields, with the numeric id in field 1 and the
-    ''' vendor in field 2. Fewer than three fields throws. When it is empty, the maintenance tables
+    ''' Label1.Text is expected as pipe-separated fields, with the mileage in field 1 and the VIN
+    ''' in field 2. Fewer than three fields throws. When it is empty, the maintenance tables
     ''' are left unfilled.
     ''' </summary>
     Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -9,17 +9,17 @@ Public Class Form7
         Me.VendorsTableAdapter1.Fill(Me.VtwinrefDataSet22.vendors)
         Me.VendorsTableAdapter.Fill(Me.VtwinrefDataSet12.vendors)
         If Label1.Text <> "" Then
-            Dim my_vendorarray() As String
-            Dim my_vendor As String
-            Dim myvendor As String = Label1.Text
-            my_vendorarray = Split(myvendor, "|")
-            Dim myid As Integer = CInt(my_vendorarray(1))
-            my_vendor = (my_vendorarray(2))
+            Dim mylinkarray() As String
+            Dim myvin As String
+            Dim mylink As String = Label1.Text
+            mylinkarray = Split(mylink, "|")
+            Dim mymiles As Integer = CInt(mylinkarray(1))
+            myvin = (mylinkarray(2))
 
             ' Both tables are filtered by the same id and Form2.Label3.Text, so refill them with
             ' the same pair to keep them in step.
-            Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, myid, Form2.Label3.Text)
-            Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, myid, Form2.Label3.Text)
+            Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, mymiles, Form2.Label3.Text)
+            Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, mymiles, Form2.Label3.Text)
 
         End If
         ' The report viewer stays hidden while this dialog is open. Both exit paths show it again
@@ -67,17 +67,17 @@ Public Class Form7
 
         If IDTextBox.Text = "" Then Exit Sub
         Dim ID As Long
-        Dim myvend As String
-        Dim myvendarray() As String
-        Dim my_vendor As String
-        Dim i As Integer
+        Dim mylink As String
+        Dim mylinkarray() As String
+        Dim myvin As String
+        Dim mymiles As Integer
 
         ID = CLng(IDTextBox.Text)
-        myvend = Label1.Text
-        myvendarray = Split(myvend, "|")
-        my_vendor = myvendarray(2)
-        i = myvendarray(1)
-        Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, i, Form2.Label3.Text)
+        mylink = Label1.Text
+        mylinkarray = Split(mylink, "|")
+        myvin = mylinkarray(2)
+        mymiles = mylinkarray(1)
+        Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, mymiles, Form2.Label3.Text)
         Me.ProcitemsTableAdapter.FillBy(Me.VtwinrefDataSet24.procitems, ComboBox1.Text, Label2.Text)
         Dim x As Integer
         ' ListBox1, ListBox2 and ListBox3 share ProcitemsBindingSource, so selecting row x in
@@ -85,35 +85,35 @@ Public Class Form7
         ' integer, or CInt throws.
         For x = 0 To ListBox1.Items.Count - 1
             ListBox1.SetSelected(x, True)
-            MaintitemTableAdapter.DeleteQuery(CInt(ListBox1.Text), CInt(ListBox2.Text), CInt(ListBox3.Text), Form2.Label3.Text, i)
+            MaintitemTableAdapter.DeleteQuery(CInt(ListBox1.Text), CInt(ListBox2.Text), CInt(ListBox3.Text), Form2.Label3.Text, mymiles)
 
 
-            Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, i, Form2.Label3.Text)
+            Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, mymiles, Form2.Label3.Text)
 
         Next
         ' The linked item rows are deleted before the procedure row they belong to.
-        Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, i, Form2.Label3.Text)
+        Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, mymiles, Form2.Label3.Text)
         MaintrecTableAdapter.DeleteQuery(ID)
-        Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, i, Form2.Label3.Text)
+        Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, mymiles, Form2.Label3.Text)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim ID As Long
-        Dim myquery As String
+        Dim mynotes As String
 
-        myquery = MrnotesTextBox.Text
+        mynotes = MrnotesTextBox.Text
         If IDTextBox.Text <> "" Then
             ID = CLng(IDTextBox.Text)
 
-            Dim myvendor As String
-            Dim myvendorarray() As String
-            Dim i As Integer
-            myvendor = Label1.Text
-            myvendorarray = Split(myvendor, "|")
-            i = myvendorarray(1)
+            Dim mylink As String
+            Dim mylinkarray() As String
+            Dim mymiles As Integer
+            mylink = Label1.Text
+            mylinkarray = Split(mylink, "|")
+            mymiles = mylinkarray(1)
             ' The refill reloads the saved values from the database into the bound controls.
-            Me.MaintrecTableAdapter.UpdateQuery(MdateDateTimePicker.Value, myquery, Label2.Text, ID)
-            Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, i, Form2.Label3.Text)
+            Me.MaintrecTableAdapter.UpdateQuery(MdateDateTimePicker.Value, mynotes, Label2.Text, ID)
+            Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, mymiles, Form2.Label3.Text)
         End If
     End Sub
 
@@ -133,30 +133,30 @@ Public Class Form7
             Else
 
                 Dim ID As Long
-                Dim myvend As String
-                Dim myvendarray() As String
-                Dim my_vendor As String
-                Dim i As Integer
+                Dim mylink As String
+                Dim mylinkarray() As String
+                Dim myvin As String
+                Dim mymiles As Integer
 
                 ID = CLng(IDTextBox.Text)
-                myvend = Label1.Text
-                myvendarray = Split(myvend, "|")
-                my_vendor = myvendarray(2)
-                i = myvendarray(1)
-                Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, i, Form2.Label3.Text)
+                mylink = Label1.Text
+                mylinkarray = Split(mylink, "|")
+                myvin = mylinkarray(2)
+                mymiles = mylinkarray(1)
+                Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, mymiles, Form2.Label3.Text)
                 Me.ProcitemsTableAdapter.FillBy(Me.VtwinrefDataSet24.procitems, ComboBox1.Text, Label2.Text)
                 Dim x As Integer
                 For x = 0 To ListBox1.Items.Count - 1
                     ListBox1.SetSelected(x, True)
-                    MaintitemTableAdapter.DeleteQuery(CInt(ListBox1.Text), CInt(ListBox2.Text), CInt(ListBox3.Text), Form2.Label3.Text, i)
+                    MaintitemTableAdapter.DeleteQuery(CInt(ListBox1.Text), CInt(ListBox2.Text), CInt(ListBox3.Text), Form2.Label3.Text, mymiles)
 
 
-                    Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, i, Form2.Label3.Text)
+                    Me.MaintitemTableAdapter.FillBy(Me.VtwinrefDataSet21.maintitem, mymiles, Form2.Label3.Text)
 
                 Next
-                Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, i, Form2.Label3.Text)
+                Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, mymiles, Form2.Label3.Text)
                 MaintrecTableAdapter.DeleteQuery(ID)
-                Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, i, Form2.Label3.Text)
+                Me.MaintrecTableAdapter.FillBy(Me.VtwinrefDataSet20.maintrec, mymiles, Form2.Label3.Text)
             End If
 
         Next
