@@ -46,13 +46,10 @@ Public Class NewActiveReport7
     End Sub
 
     Private Sub NewActiveReport7_PageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.PageStart
-        Dim CurrentMileage As Integer
-        Dim LastServiceMileage As Integer
-        Dim CurrentSettingMileage As Integer
-        If Not TryGetMileage(TextBox1.Value, CurrentMileage) OrElse Not TryGetMileage(TextBox2.Value, LastServiceMileage) _
-            OrElse Not TryGetMileage(Form1.TextBox2.Text, CurrentSettingMileage) Then
-            Exit Sub
-        End If
+        If Not (IsNumeric(TextBox1.Value) AndAlso IsNumeric(TextBox2.Value) AndAlso IsNumeric(Form1.TextBox2.Text)) Then Exit Sub
+        Dim CurrentMileage As Integer = CInt(TextBox1.Value)
+        Dim LastServiceMileage As Integer = CInt(TextBox2.Value)
+        Dim CurrentSettingMileage As Integer = CInt(Form1.TextBox2.Text)
 
         ' TextBox4 is only recalculated when inccmt is above zero.
         If TextBox2.Value > 0 Then
@@ -62,13 +59,6 @@ Public Class NewActiveReport7
         End If
 
     End Sub
-
-    Private Function TryGetMileage(ByVal value As Object, ByRef result As Integer) As Boolean
-        Dim number As Double
-        If Not Double.TryParse(Convert.ToString(value), number) Then Return False
-        result = CInt(number)
-        Return True
-    End Function
 
     Private Sub NewActiveReport7_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         ' Copies the odometer reading entered on the main screen.
